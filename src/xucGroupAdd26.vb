@@ -120,6 +120,7 @@ Public Class xucGroupAdd26
     Public Sub Clear()
         m_Status = Actions.Add
         SetData(New SYS_GROUP)
+        txtGroup_ID.Focus()
     End Sub
 
     ''' <summary>
