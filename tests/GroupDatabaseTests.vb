@@ -60,6 +60,7 @@ Public Class GroupDatabaseTests
     Public Sub DeleteLoadsTheRoleAndRemovesItsRow()
         SqlServerFixture.AddGroup("R-DEL", "Guests")
         Using form As New xfmGroupAdd(Actions.Delete, New SYS_GROUP With {.Group_ID = "R-DEL"})
+            Assert.Equal("Vai Trò", form.Text)
             Assert.Equal("Guests", Find(Of TextBox)(form, "txtGroup_Name").Text)
             form.Delete()
         End Using

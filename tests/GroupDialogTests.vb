@@ -41,7 +41,7 @@ Public Class GroupDialogTests
     End Sub
 
     <Fact>
-    Public Sub SaveWithoutGroupIdShowsTheErrorAndStaysOpen()
+    Public Sub SaveWithoutGroupIdOrNameShowsTheErrorAndStaysOpen()
         Using form As New xfmGroupAdd(Actions.Add)
             Dim added As Integer = 0
             AddHandler form.Added, Sub(sender, item) added += 1
@@ -49,6 +49,10 @@ Public Class GroupDialogTests
             Fill(form, "", "Admins")
             Assert.True(Press(form, Keys.Control Or Keys.S))
             Assert.NotEqual("", ErrorBeside(form, "txtGroup_ID"))
+            Fill(form, "G1", " ")
+            Assert.True(Press(form, Keys.Control Or Keys.S))
+            Assert.Equal("", ErrorBeside(form, "txtGroup_ID"))
+            Assert.NotEqual("", ErrorBeside(form, "txtGroup_Name"))
             Assert.Equal(0, added)
             Assert.True(form.Visible)
         End Using
