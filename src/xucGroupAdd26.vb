@@ -1,6 +1,5 @@
 Imports Perfect.ERP
 Imports Perfect.Common
-Imports System.Data.SqlClient
 
 ''' <summary>
 ''' The role editor inside xfmGroupAdd: shows, saves and deletes one row of table SYS_GROUP.
@@ -53,8 +52,8 @@ Public Class xucGroupAdd26
     Public Sub SetData(ByVal Group_ID As String)
         Dim Item As New SYS_GROUP
         If Group_ID <> "" Then
-            Using cnn As New SqlConnection(My.Settings.ERP31ConnectionString)
-                Using reader As SqlDataReader = CreateCommand(cnn, "SELECT Group_ID, Group_Name, Group_NameEn, Description, Active FROM SYS_GROUP WHERE Group_ID = @Group_ID", Group_ID).ExecuteReader()
+            Using cnn As New Global.System.Data.SqlClient.SqlConnection(My.Settings.ERP31ConnectionString)
+                Using reader As Global.System.Data.SqlClient.SqlDataReader = CreateCommand(cnn, "SELECT Group_ID, Group_Name, Group_NameEn, Description, Active FROM SYS_GROUP WHERE Group_ID = @Group_ID", Group_ID).ExecuteReader()
                     If reader.Read() Then
                         Item.Group_ID = reader("Group_ID").ToString
                         Item.Group_Name = reader("Group_Name").ToString
@@ -99,15 +98,15 @@ Public Class xucGroupAdd26
             Sql = "INSERT INTO SYS_GROUP (Group_ID, Group_Name, Group_NameEn, Description, Active) VALUES (@Group_ID, @Group_Name, @Group_NameEn, @Description, @Active)"
         End If
         Try
-            Using cnn As New SqlConnection(My.Settings.ERP31ConnectionString)
-                Dim cmd As SqlCommand = CreateCommand(cnn, Sql, Item.Group_ID)
+            Using cnn As New Global.System.Data.SqlClient.SqlConnection(My.Settings.ERP31ConnectionString)
+                Dim cmd As Global.System.Data.SqlClient.SqlCommand = CreateCommand(cnn, Sql, Item.Group_ID)
                 cmd.Parameters.Add("@Group_Name", SqlDbType.NVarChar, 100).Value = Item.Group_Name
                 cmd.Parameters.Add("@Group_NameEn", SqlDbType.NVarChar, 100).Value = Item.Group_NameEn
                 cmd.Parameters.Add("@Description", SqlDbType.NVarChar, 255).Value = Item.Description
                 cmd.Parameters.Add("@Active", SqlDbType.Bit).Value = Item.Active
                 cmd.ExecuteNonQuery()
             End Using
-        Catch ex As SqlException
+        Catch ex As Global.System.Data.SqlClient.SqlException
             ErrorProvider1.SetError(txtGroup_ID, ex.Message)
             Return
         End Try
@@ -127,7 +126,7 @@ Public Class xucGroupAdd26
     ''' Deletes the shown role's SYS_GROUP row.
     ''' </summary>
     Public Sub Delete()
-        Using cnn As New SqlConnection(My.Settings.ERP31ConnectionString)
+        Using cnn As New Global.System.Data.SqlClient.SqlConnection(My.Settings.ERP31ConnectionString)
             CreateCommand(cnn, "DELETE FROM SYS_GROUP WHERE Group_ID = @Group_ID", txtGroup_ID.Text.Trim).ExecuteNonQuery()
         End Using
     End Sub
@@ -145,9 +144,9 @@ Public Class xucGroupAdd26
     ''' <summary>
     ''' Opens the connection and gives a command that has the parameter @Group_ID.
     ''' </summary>
-    Private Function CreateCommand(ByVal cnn As SqlConnection, ByVal Sql As String, ByVal Group_ID As String) As SqlCommand
+    Private Function CreateCommand(ByVal cnn As Global.System.Data.SqlClient.SqlConnection, ByVal Sql As String, ByVal Group_ID As String) As Global.System.Data.SqlClient.SqlCommand
         cnn.Open()
-        Dim cmd As New SqlCommand(Sql, cnn)
+        Dim cmd As New Global.System.Data.SqlClient.SqlCommand(Sql, cnn)
         cmd.Parameters.Add("@Group_ID", SqlDbType.VarChar, 20).Value = Group_ID
         Return cmd
     End Function
