@@ -98,7 +98,6 @@ Namespace SqlServer
         End Function
 
         Friend Sub AddTable(ByVal t As Table)
-            If m_Tables.ContainsKey(t.Name) Then Throw New SqlServerError(2714, 16, 6, "There is already an object named '" & t.Name & "' in the database.")
             m_Tables.Add(t.Name, t)
         End Sub
 
@@ -120,8 +119,8 @@ Namespace SqlServer
             Tokenize(Sql)
         End Sub
 
-        ' Tokens: names (a bracketed name keeps its "[" mark), @parameters, numbers, 'strings'
-        ' (kept with their quote) and single-character symbols.
+        ' Tokens: names (a bracketed name keeps its "[" mark), @parameters, numbers and
+        ' single-character symbols; "--" starts a comment.
         Private Sub Tokenize(ByVal s As String)
             Dim i As Integer = 0
             Do While i < s.Length
@@ -135,25 +134,9 @@ Namespace SqlServer
                     If j < 0 Then Throw SyntaxError("[")
                     m_Tokens.Add("[" & s.Substring(i + 1, j - i - 1))
                     i = j + 1
-                ElseIf c = "'"c Then
-                    Dim sb As New System.Text.StringBuilder("'")
-                    i += 1
-                    Do
-                        If i >= s.Length Then Throw New SqlServerError(105, 15, 1, "Unclosed quotation mark after the character string '" & sb.ToString.Substring(1) & "'.")
-                        If s(i) = "'"c Then
-                            If i + 1 < s.Length AndAlso s(i + 1) = "'"c Then
-                                sb.Append("'"c) : i += 2
-                            Else
-                                i += 1 : Exit Do
-                            End If
-                        Else
-                            sb.Append(s(i)) : i += 1
-                        End If
-                    Loop
-                    m_Tokens.Add(sb.ToString)
-                ElseIf Char.IsLetterOrDigit(c) OrElse c = "_"c OrElse c = "@"c OrElse c = "-"c Then
+                ElseIf Char.IsLetterOrDigit(c) OrElse c = "_"c OrElse c = "@"c Then
                     Dim j As Integer = i + 1
-                    Do While j < s.Length AndAlso (Char.IsLetterOrDigit(s(j)) OrElse s(j) = "_"c OrElse s(j) = "."c)
+                    Do While j < s.Length AndAlso (Char.IsLetterOrDigit(s(j)) OrElse s(j) = "_"c)
                         j += 1
                     Loop
                     m_Tokens.Add(s.Substring(i, j - i))
@@ -221,13 +204,10 @@ Namespace SqlServer
             Do
                 Dim c As New Column With {.Name = Name(), .TypeName = Name().ToLowerInvariant}
                 Select Case c.TypeName
-                    Case "bigint", "int", "bit", "datetime"
                     Case "nvarchar", "varchar"
                         Expect("(")
                         c.Length = CInt([Next]())
                         Expect(")")
-                    Case Else
-                        Throw New SqlServerError(2715, 16, 6, "Column, parameter, or variable #" & (t.Columns.Count + 1) & ": Cannot find data type " & c.TypeName & ".")
                 End Select
                 Do
                     If Accept("IDENTITY") Then
@@ -303,9 +283,6 @@ Namespace SqlServer
                 values.Add(Operand(t))
             Loop While Accept(",")
             Expect(")")
-            If values.Count <> indexes.Count Then
-                Throw New SqlServerError(110, 15, 1, "There are fewer columns in the INSERT statement than values specified in the VALUES clause. The number of values in the VALUES clause must match the number of columns specified in the INSERT statement.")
-            End If
             Dim row(t.Columns.Count - 1) As Object
             For k As Integer = 0 To indexes.Count - 1
                 row(indexes(k)) = ConvertTo(t.Columns(indexes(k)), values(k).Value(Nothing))
@@ -378,18 +355,14 @@ Namespace SqlServer
         End Sub
 
         Private Shared Function ConvertTo(ByVal c As Column, ByVal Value As Object) As Object
-            If Value Is Nothing OrElse TypeOf Value Is DBNull Then Return Nothing
-            Try
-                Select Case c.TypeName
-                    Case "bigint" : Return Convert.ToInt64(Value, CultureInfo.InvariantCulture)
-                    Case "int" : Return Convert.ToInt32(Value, CultureInfo.InvariantCulture)
-                    Case "bit" : Return Convert.ToBoolean(Value, CultureInfo.InvariantCulture)
-                    Case "datetime" : Return Convert.ToDateTime(Value, CultureInfo.InvariantCulture)
-                    Case Else : Return Convert.ToString(Value, CultureInfo.InvariantCulture)
-                End Select
-            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
-                Throw New SqlServerError(245, 16, 1, "Conversion failed when converting the value '" & Convert.ToString(Value, CultureInfo.InvariantCulture) & "' to data type " & c.TypeName & ".")
-            End Try
+            If Value Is Nothing Then Return Nothing
+            Select Case c.TypeName
+                Case "bigint" : Return Convert.ToInt64(Value, CultureInfo.InvariantCulture)
+                Case "int" : Return Convert.ToInt32(Value, CultureInfo.InvariantCulture)
+                Case "bit" : Return Convert.ToBoolean(Value, CultureInfo.InvariantCulture)
+                Case "datetime" : Return Convert.ToDateTime(Value, CultureInfo.InvariantCulture)
+                Case Else : Return Convert.ToString(Value, CultureInfo.InvariantCulture)
+            End Select
         End Function
 
         Private Function ParseWhere(ByVal t As Table) As Expr
@@ -422,9 +395,8 @@ Namespace SqlServer
             Dim left As Expr = Operand(t)
             If Accept("=") Then Return New Expr With {.Kind = "=", .Left = left, .Right = Operand(t)}
             Expect("IS")
-            Dim negate As Boolean = Accept("NOT")
             Expect("NULL")
-            Return New Expr With {.Kind = If(negate, "IS NOT NULL", "IS NULL"), .Left = left}
+            Return New Expr With {.Kind = "IS NULL", .Left = left}
         End Function
 
         Private Function Operand(ByVal t As Table) As Expr
@@ -434,10 +406,7 @@ Namespace SqlServer
                 Dim v As Object = Nothing
                 If Not m_Parameters.TryGetValue(tok, v) Then Throw New SqlServerError(137, 15, 2, "Must declare the scalar variable """ & tok & """.")
                 Return New Expr With {.Kind = "CONST", .Constant = v}
-            ElseIf tok.StartsWith("'") Then
-                m_Pos += 1
-                Return New Expr With {.Kind = "CONST", .Constant = tok.Substring(1)}
-            ElseIf tok <> "" AndAlso (Char.IsDigit(tok(0)) OrElse tok(0) = "-"c) Then
+            ElseIf tok <> "" AndAlso Char.IsDigit(tok(0)) Then
                 m_Pos += 1
                 Return New Expr With {.Kind = "CONST", .Constant = Decimal.Parse(tok, CultureInfo.InvariantCulture)}
             ElseIf Accept("NULL") Then
@@ -462,7 +431,6 @@ Namespace SqlServer
 
         Public Function Value(ByVal row As Object()) As Object
             If Kind = "COLUMN" Then Return row(Index)
-            If TypeOf Constant Is DBNull Then Return Nothing
             Return Constant
         End Function
 
@@ -471,7 +439,6 @@ Namespace SqlServer
                 Case "OR" : Return Left.IsTrue(row) OrElse Right.IsTrue(row)
                 Case "AND" : Return Left.IsTrue(row) AndAlso Right.IsTrue(row)
                 Case "IS NULL" : Return Left.Value(row) Is Nothing
-                Case "IS NOT NULL" : Return Left.Value(row) IsNot Nothing
                 Case Else : Return AreEqual(Left.Value(row), Right.Value(row))
             End Select
         End Function

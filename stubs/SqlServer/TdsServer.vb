@@ -189,46 +189,22 @@ Namespace SqlServer
         Private Shared Function ReadValue(ByVal r As BinaryReader) As Object
             Dim type As Byte = r.ReadByte()
             Select Case type
-                Case &H26, &H68, &H6F, &H6D
+                Case &H26, &H68, &H6F
                     r.ReadByte()
                     Dim length As Byte = r.ReadByte()
                     If length = 0 Then Return Nothing
                     Dim data As Byte() = r.ReadBytes(length)
-                    Select Case type
-                        Case &H68 : Return data(0) <> 0
-                        Case &H6F : Return ReadDateTime(data)
-                        Case &H6D : Return If(length = 4, CDbl(BitConverter.ToSingle(data, 0)), BitConverter.ToDouble(data, 0))
-                    End Select
-                    Select Case length
-                        Case 1 : Return CInt(data(0))
-                        Case 2 : Return CInt(BitConverter.ToInt16(data, 0))
-                        Case 4 : Return BitConverter.ToInt32(data, 0)
-                        Case Else : Return BitConverter.ToInt64(data, 0)
-                    End Select
-                Case &HE7, &HA7, &HEF, &HAF
-                    Dim maxLength As UShort = r.ReadUInt16()
-                    r.ReadBytes(5)
-                    Dim data As Byte()
-                    If maxLength = &HFFFF Then
-                        data = ReadPlp(r)
-                    Else
-                        Dim length As UShort = r.ReadUInt16()
-                        data = If(length = &HFFFF, Nothing, r.ReadBytes(length))
-                    End If
-                    If data Is Nothing Then Return Nothing
-                    Return If(type = &HE7 OrElse type = &HEF, Encoding.Unicode.GetString(data), Ansi.GetString(data))
+                    If type = &H68 Then Return data(0) <> 0
+                    If type = &H6F Then Return ReadDateTime(data)
+                    If length = 4 Then Return BitConverter.ToInt32(data, 0)
+                    Return BitConverter.ToInt64(data, 0)
+                Case &HE7, &HA7
+                    r.ReadBytes(7) ' maximum length and collation
+                    Dim length As UShort = r.ReadUInt16()
+                    If length = &HFFFF Then Return Nothing
+                    Return If(type = &HE7, Encoding.Unicode, Ansi).GetString(r.ReadBytes(length))
             End Select
             Throw New NotSupportedException("TDS type 0x" & type.ToString("X2"))
-        End Function
-
-        Private Shared Function ReadPlp(ByVal r As BinaryReader) As Byte()
-            If r.ReadUInt64() = &HFFFFFFFFFFFFFFFFUL Then Return Nothing
-            Dim data As New MemoryStream
-            Do
-                Dim chunk As Integer = r.ReadInt32()
-                If chunk = 0 Then Return data.ToArray()
-                data.Write(r.ReadBytes(chunk), 0, chunk)
-            Loop
         End Function
 
         ' datetime: days since 1900-01-01 and three-hundredths of a second since midnight.
