@@ -7,10 +7,11 @@ Imports Xunit
 Public Class SqlServerFixture
     Implements IDisposable
 
+    Private Shared ReadOnly ConnectionString As String = Global.Perfect.Security.My.MySettings.Default.ERP31ConnectionString
     Private ReadOnly m_Server As TdsServer
 
     Public Sub New()
-        Dim source As String = New SqlConnectionStringBuilder(Global.Perfect.Security.My.MySettings.Default.ERP31ConnectionString).DataSource
+        Dim source As String = New SqlConnectionStringBuilder(ConnectionString).DataSource
         Dim schema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "ERP31.sql")
         m_Server = New TdsServer(Database.Load(schema), CInt(source.Substring(source.IndexOf(","c) + 1)))
         m_Server.Start()
@@ -23,7 +24,7 @@ Public Class SqlServerFixture
 
     ''' <summary>A SYS_GROUP row as the database holds it, or Nothing.</summary>
     Public Shared Function GroupRow(ByVal Group_ID As String) As Object()
-        Using cnn As New SqlConnection(Global.Perfect.Security.My.MySettings.Default.ERP31ConnectionString)
+        Using cnn As New SqlConnection(ConnectionString)
             cnn.Open()
             Dim cmd As New SqlCommand("SELECT Group_ID, Group_Name, Group_NameEn, Description, Active FROM SYS_GROUP WHERE Group_ID = @Group_ID", cnn)
             cmd.Parameters.AddWithValue("@Group_ID", Group_ID)
@@ -37,7 +38,7 @@ Public Class SqlServerFixture
     End Function
 
     Public Shared Sub AddGroup(ByVal Group_ID As String, ByVal Group_Name As String)
-        Using cnn As New SqlConnection(Global.Perfect.Security.My.MySettings.Default.ERP31ConnectionString)
+        Using cnn As New SqlConnection(ConnectionString)
             cnn.Open()
             Dim cmd As New SqlCommand("INSERT INTO SYS_GROUP (Group_ID, Group_Name, Active) VALUES (@Group_ID, @Group_Name, @Active)", cnn)
             cmd.Parameters.AddWithValue("@Group_ID", Group_ID)
