@@ -68,8 +68,9 @@ Partial Public Class xfmGroupAdd
         End If
         If ucAdd.IsClose = CloseOrNew.Close Then
             Me.Close()
+        Else
+            ucAdd.Clear()
         End If
-        ucAdd.Clear()
     End Sub
 
     Private Sub ucAdd_CancelClick(ByVal sender As Object)

@@ -13,12 +13,14 @@ Public Class GroupDatabaseTests
             AddHandler form.Added, Sub(sender, item) added = item
             form.Show()
             Fill(form, "R-ADD", "Quản trị")
+            Dim groupId As TextBox = Find(Of TextBox)(form, "txtGroup_ID")
             Find(Of TextBox)(form, "txtGroup_NameEn").Text = "Admins"
             Find(Of CheckBox)(form, "chkActive").Checked = True
             Assert.True(Press(form, Keys.Control Or Keys.S))
             Assert.Equal("R-ADD", added.Group_ID)
             Assert.Equal("Admins", added.Group_NameEn)
             Assert.False(form.Visible)
+            Assert.Equal("R-ADD", groupId.Text)
         End Using
         Assert.Equal(New Object() {"R-ADD", "Quản trị", "Admins", "", True}, SqlServerFixture.GroupRow("R-ADD"))
     End Sub
